@@ -18,7 +18,7 @@ Public Class Form1
 
             For i As Integer = 1 To 1
 
-                ' Int(True) is -1, so a checked box sends -1 and an unchecked one sends 0.
+                ' Int(True) is 1, so a checked box sends 1 and an unchecked one sends 0.
                 p.CreerSaisieRegie(edtChantier.Text, edtDateDemandeString.Text, edtElement.Text, CDbl(edtQuantite.Text), edtUnite.Text, CDbl(edtDebourse.Text),
                                            edtSalarie.Text, edtMO.Text, edtTempsH.Text, Int(cbxFacturable.Checked), edtInformation.Text, sRetour)
 
