@@ -33,6 +33,7 @@ Public Class Form1
 
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnLoad.Click
+        If Not IsNothing(p) Then p.Unload()
         p = New MDESAV.MDEAutomationActiveX
         Dim sRetour As String = ""
         p.Load(edtCheminDLL.Text, edtUser.Text, edtPassword.Text, sRetour)
