@@ -5,7 +5,7 @@ Public Class Form1
     ''' <summary>
     ''' Before Load is clicked, p is Nothing and the call fails into the Catch.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnCreerSaisie.Click
+    Private Sub btnCreerSaisie_Click(sender As Object, e As EventArgs) Handles btnCreerSaisie.Click
         Try
             Dim sRetour As String = ""
 
@@ -32,7 +32,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnLoad.Click
+    Private Sub btnLoad_Click(sender As Object, e As EventArgs) Handles btnLoad.Click
         If Not IsNothing(p) Then p.Unload()
         p = New MDESAV.MDEAutomationActiveX
         Dim sRetour As String = ""
@@ -40,11 +40,11 @@ Public Class Form1
         txtRetour.Text = sRetour
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles btnUnload.Click
+    Private Sub btnUnload_Click(sender As Object, e As EventArgs) Handles btnUnload.Click
         If Not IsNothing(p) Then p.Unload()
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnSwitch.Click
+    Private Sub btnSwitch_Click(sender As Object, e As EventArgs) Handles btnSwitch.Click
         If Not IsNothing(p) Then p.SwitchDossier(edtDossier.Text)
     End Sub
 
